@@ -76,7 +76,7 @@ Partial Public Class FormMain
         Dim shutup As String       'Used to suppress message.
         Dim F As Integer
         F = FreeFile()
-        FileOpen(F, "C:\Documents and Settings\Preferred Customer\My Documents\VBFiles\Sneaker\Adult Sneaker Prices.txt", OpenMode.Input)
+        FileOpen(F, "Adult Sneaker Prices.txt", OpenMode.Input)
         ' The first value in each file is read and thrown away before the five rows.
         Input(F, shutup)
         ' Fields must appear in this order in each row: XTrain, BBall, Fit, Run, Walk, then Brand.
@@ -92,7 +92,7 @@ Partial Public Class FormMain
         Next
         FileClose(F)
         F = FreeFile()
-        FileOpen(F, "C:\Documents and Settings\Preferred Customer\My Documents\VBFiles\Sneaker\Child Sneaker Prices.txt", OpenMode.Input)
+        FileOpen(F, "Child Sneaker Prices.txt", OpenMode.Input)
         Input(F, shutup)
         For i = 1 To 5
             Input(F, Child(i).XTrain)
