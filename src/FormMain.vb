@@ -330,7 +330,7 @@ Partial Public Class FormMain
     Private Sub MenuItemExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemExit.Click
         Dim Password As String
         Password = InputBox("Enter password to quit", "USER CHECK")
-        If Password = "741852" Then Me.Close() Else : MsgBox("Password incorrect.")
+        If Password = "741852" Then Me.Close() Else MsgBox("Password incorrect.")
     End Sub
 
 
