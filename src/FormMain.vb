@@ -26,7 +26,6 @@ Partial Public Class FormMain
         Dim Walk As Double
     End Structure
 
-    Public Const boo As String = "boo"
     ''' <summary>
     ''' Bounds are 0 to 5, so each array holds six rows. Row 0 is never read from file and stays all
     ''' zero; rows 1 to 5 hold the brands in the order the Select Case blocks map them.
@@ -172,13 +171,13 @@ Partial Public Class FormMain
         If SizeCheck And BrandCheck And QuantCheck Then
             ' "#" shows no leading zero: 2 x 49.99 + 1 x 30 = 129.98 shows "$129.98", but 0.5
             ' would show "$.50".
-            LabelPrice.Text = "Your Price: " & Format(CalcPrice(boo), "$#.00")
+            LabelPrice.Text = "Your Price: " & Format(CalcPrice(), "$#.00")
         End If
     End Sub
 
 
     'The following function calculates the price.
-    Private Function CalcPrice(ByVal boo) As Double
+    Private Function CalcPrice() As Double
         Dim i As Integer
         Select Case ComboBoxBrand.SelectedItem
             Case "Addidas"
@@ -205,10 +204,10 @@ Partial Public Class FormMain
     'to the appropriate subroutine that enables
     'or disables the QUANTITY combobox.
     Private Sub ComboBoxBrand_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxBrand.SelectedValueChanged
-        EnableDisableComboBoxQuant(boo)
+        EnableDisableComboBoxQuant()
         LabelPrice.Text = "Your Price"
     End Sub
-    Private Sub EnableDisableComboBoxQuant(ByVal boo)
+    Private Sub EnableDisableComboBoxQuant()
         Dim i As Integer
         Dim objControl As Control
         Dim objComboBoxQuant As ComboBox
@@ -272,12 +271,12 @@ Partial Public Class FormMain
 
 
     Private Sub RadioButtonAdult_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonAdult.Click
-        EnableDisableComboBoxQuant(boo)
+        EnableDisableComboBoxQuant()
         LabelPrice.Text = "Your Price"
     End Sub
 
     Private Sub RadioButtonChild_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonChild.Click
-        EnableDisableComboBoxQuant(boo)
+        EnableDisableComboBoxQuant()
         LabelPrice.Text = "Your Price"
     End Sub
 
