@@ -72,12 +72,12 @@ Partial Public Class FormMain
             End With
         Next
         'The following reads in data and assigns it to the arrays.
-        Dim shutup As String       'Used to suppress message.
+        Dim FileTitle As String       'The title at the top of each price file.
         Dim F As Integer
         F = FreeFile()
         FileOpen(F, "Adult Sneaker Prices.txt", OpenMode.Input)
         ' The first value in each file is read and thrown away before the five rows.
-        Input(F, shutup)
+        Input(F, FileTitle)
         ' Fields must appear in this order in each row: XTrain, BBall, Fit, Run, Walk, then Brand.
         ' The row number, not the Brand text, decides which brand a row prices, so rows must
         ' follow the Addidas, Reebok, Nike, Etonic, Converse order.
@@ -92,7 +92,7 @@ Partial Public Class FormMain
         FileClose(F)
         F = FreeFile()
         FileOpen(F, "Child Sneaker Prices.txt", OpenMode.Input)
-        Input(F, shutup)
+        Input(F, FileTitle)
         For i = 1 To 5
             Input(F, Child(i).XTrain)
             Input(F, Child(i).BBall)
